@@ -32,13 +32,18 @@ Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click '計算
         Dim CrM, CrP, CrL, SigmaM, SigmaP As Double
 
-        ' Parse throws on empty or non-numeric text. A zero model density or model tension gives
-        ' Infinity in the ratios.
-        CrM = Double.Parse(DensityM.Text)
-        CrP = Double.Parse(DensityP.Text)
-        CrL = Double.Parse(ScaleL.Text)
-        SigmaP = Double.Parse(TensionP.Text)
-        SigmaM = Double.Parse(TensionM.Text)
+        ' Empty or non-numeric text is reported and leaves the ratios as they were. A zero model
+        ' density or model tension gives Infinity in the ratios.
+        Try
+            CrM = Double.Parse(DensityM.Text)
+            CrP = Double.Parse(DensityP.Text)
+            CrL = Double.Parse(ScaleL.Text)
+            SigmaP = Double.Parse(TensionP.Text)
+            SigmaM = Double.Parse(TensionM.Text)
+        Catch ex As FormatException
+            MessageBox.Show("請在各欄輸入數字。", "計算")
+            Exit Sub
+        End Try
 
         Dim CrLM, CrSigma, CrTension, CrV, CrT, CrQ, CrA, Crs, CrE, CrF, CrP2, CrM2, CrW As Double
 

@@ -70,12 +70,27 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ComputeWithEmptyLengthScaleThrowsAndLeavesRatios()
+    Public Sub ComputeWithEmptyLengthScaleReportsItAndLeavesRatios()
         Using form = ShownForm()
             Type(form, "25", "0.073", "0.073", "1.01", "1.01")
             Click(form, "Button1")
             form.Controls("ScaleL").Text = ""
-            Assert.Throws(Of FormatException)(Sub() Click(form, "Button1"))
+            Dim report As String = Nothing
+            Dim closeReport As EventHandler =
+                Sub(sender, e)
+                    Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
+                    If shown IsNot Nothing Then
+                        report = shown.Text
+                        shown.Close()
+                    End If
+                End Sub
+            AddHandler Application.Idle, closeReport
+            Try
+                Click(form, "Button1")
+            Finally
+                RemoveHandler Application.Idle, closeReport
+            End Try
+            Assert.Equal("計算", report)
             Assert.Equal("0.20000", form.Controls("RatioV").Text)
             Assert.Equal("5.00000", form.Controls("RatioW").Text)
         End Using
