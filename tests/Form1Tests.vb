@@ -20,26 +20,32 @@ Public Class Form1Tests
         DirectCast(form.Controls(button), Button).PerformClick()
     End Sub
 
-    <Fact>
-    Public Sub StartOpensForm1WithDensitiesAt101()
-        Dim opened As Form = Nothing
-        Dim densities As String = Nothing
-        Dim closeWhenShown As EventHandler =
+    ' Runs a modal loop, reads the first form other than skip that it shows, and closes that form.
+    Private Shared Function ReadFormShownDuring(run As Action, read As Func(Of Form, String), Optional skip As Form = Nothing) As String
+        Dim result As String = Nothing
+        Dim readAndClose As EventHandler =
             Sub(sender, e)
-                If opened Is Nothing AndAlso Application.OpenForms.Count > 0 Then
-                    opened = Application.OpenForms(0)
-                    densities = opened.Controls("DensityP").Text & " " & opened.Controls("DensityM").Text
-                    opened.Close()
+                Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot skip)
+                If result Is Nothing AndAlso shown IsNot Nothing Then
+                    result = read(shown)
+                    shown.Close()
                 End If
             End Sub
-        AddHandler Application.Idle, closeWhenShown
+        AddHandler Application.Idle, readAndClose
         Try
-            GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing)
+            run()
         Finally
-            RemoveHandler Application.Idle, closeWhenShown
+            RemoveHandler Application.Idle, readAndClose
         End Try
-        Assert.IsType(Of Form1)(opened)
-        Assert.Equal("1.01 1.01", densities)
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub StartOpensForm1WithDensitiesAt101()
+        Dim opened = ReadFormShownDuring(
+            Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, Nothing),
+            Function(f) f.GetType().FullName & " " & f.Controls("DensityP").Text & " " & f.Controls("DensityM").Text)
+        Assert.Equal("WeberNumber.Form1 1.01 1.01", opened)
     End Sub
 
     <Theory>
@@ -75,22 +81,7 @@ Public Class Form1Tests
             Type(form, "25", "0.073", "0.073", "1.01", "1.01")
             Click(form, "Button1")
             form.Controls("ScaleL").Text = ""
-            Dim report As String = Nothing
-            Dim closeReport As EventHandler =
-                Sub(sender, e)
-                    Dim shown = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot form)
-                    If shown IsNot Nothing Then
-                        report = shown.Text
-                        shown.Close()
-                    End If
-                End Sub
-            AddHandler Application.Idle, closeReport
-            Try
-                Click(form, "Button1")
-            Finally
-                RemoveHandler Application.Idle, closeReport
-            End Try
-            Assert.Equal("計算", report)
+            Assert.Equal("計算", ReadFormShownDuring(Sub() Click(form, "Button1"), Function(f) f.Text, form))
             Assert.Equal("0.20000", form.Controls("RatioV").Text)
             Assert.Equal("5.00000", form.Controls("RatioW").Text)
         End Using
