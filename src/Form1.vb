@@ -30,13 +30,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click '計算
-        Dim CrM, CrP, CrL, SigmaM, SigmaP As Double
+        Dim RhoM, RhoP, CrL, SigmaM, SigmaP As Double
 
         ' Empty or non-numeric text is reported and leaves the ratios as they were. A zero model
         ' density or model tension gives Infinity in the ratios.
         Try
-            CrM = Double.Parse(DensityM.Text)
-            CrP = Double.Parse(DensityP.Text)
+            RhoM = Double.Parse(DensityM.Text)
+            RhoP = Double.Parse(DensityP.Text)
             CrL = Double.Parse(ScaleL.Text)
             SigmaP = Double.Parse(TensionP.Text)
             SigmaM = Double.Parse(TensionM.Text)
@@ -45,33 +45,32 @@ Public Class Form1
             Exit Sub
         End Try
 
-        Dim CrLM, CrSigma, CrTension, CrV, CrT, CrQ, CrA, Crs, CrE, CrF, CrP2, CrM2, CrW As Double
+        Dim CrLM, CrRho, CrTension, CrV, CrT, CrQ, CrA, CrS, CrE, CrF, CrP, CrM, CrW As Double
 
         CrLM = CrL '長度縮尺比
 
-        ' Despite the name, this holds the ratio of prototype density to model density.
-        CrSigma = CrP / CrM '密度縮尺比
+        CrRho = RhoP / RhoM '密度縮尺比
 
         CrTension = SigmaP / SigmaM '表面張力縮尺比
 
         ' Weber similarity keeps ρV²L/σ equal in prototype and model, so Vr = sqrt(σr/(ρr·Lr)).
         ' For example, Lr=25 with σr=ρr=1 gives Vr=0.2.
-        CrV = Math.Sqrt(CrTension) / Math.Sqrt(CrSigma) / Math.Sqrt(CrLM) '速度縮尺比
+        CrV = Math.Sqrt(CrTension) / Math.Sqrt(CrRho) / Math.Sqrt(CrLM) '速度縮尺比
 
         ' This equals Lr/Vr. With Lr=25 it gives 125, so Qr=125 and ar=0.0016.
-        CrT = CrLM ^ 1.5 / Math.Sqrt(CrTension) * Math.Sqrt(CrSigma) '時間縮尺比
+        CrT = CrLM ^ 1.5 / Math.Sqrt(CrTension) * Math.Sqrt(CrRho) '時間縮尺比
 
         CrQ = CrLM * CrLM * CrLM / CrT '流量縮尺比
 
         CrA = CrLM / CrT / CrT '加速度縮尺比
 
-        CrS = CrLM * CrLM * CrLM * CrSigma
+        CrS = CrLM * CrLM * CrLM * CrRho
 
         CrF = CrS * CrA
 
-        CrP2 = CrF / CrLM / CrLM
+        CrP = CrF / CrLM / CrLM
 
-        CrM2 = CrS * CrV
+        CrM = CrS * CrV
 
         CrE = CrF * CrLM
 
@@ -87,8 +86,8 @@ Public Class Form1
         RatioS.Text = CrS.ToString("f5")
         RatioE.Text = CrE.ToString("f5")
         RatioF.Text = CrF.ToString("f5")
-        RatioP.Text = CrP2.ToString("f5")
-        RatioM.Text = CrM2.ToString("f5")
+        RatioP.Text = CrP.ToString("f5")
+        RatioM.Text = CrM.ToString("f5")
         RatioW.Text = CrW.ToString("f5")
 
 
