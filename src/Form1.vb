@@ -37,7 +37,7 @@ Public Class Form1
         Try
             RhoM = Double.Parse(DensityM.Text)
             RhoP = Double.Parse(DensityP.Text)
-            CrL = Double.Parse(ScaleL.Text)
+            CrL = Double.Parse(ScaleL.Text) '長度縮尺比
             SigmaP = Double.Parse(TensionP.Text)
             SigmaM = Double.Parse(TensionM.Text)
         Catch ex As FormatException
@@ -45,9 +45,7 @@ Public Class Form1
             Exit Sub
         End Try
 
-        Dim CrLM, CrRho, CrTension, CrV, CrT, CrQ, CrA, CrS, CrE, CrF, CrP, CrM, CrW As Double
-
-        CrLM = CrL '長度縮尺比
+        Dim CrRho, CrTension, CrV, CrT, CrQ, CrA, CrS, CrE, CrF, CrP, CrM, CrW As Double
 
         CrRho = RhoP / RhoM '密度縮尺比
 
@@ -55,24 +53,24 @@ Public Class Form1
 
         ' Weber similarity keeps ρV²L/σ equal in prototype and model, so Vr = sqrt(σr/(ρr·Lr)).
         ' For example, Lr=25 with σr=ρr=1 gives Vr=0.2.
-        CrV = Math.Sqrt(CrTension) / Math.Sqrt(CrRho) / Math.Sqrt(CrLM) '速度縮尺比
+        CrV = Math.Sqrt(CrTension) / Math.Sqrt(CrRho) / Math.Sqrt(CrL) '速度縮尺比
 
         ' This equals Lr/Vr. With Lr=25 it gives 125, so Qr=125 and ar=0.0016.
-        CrT = CrLM ^ 1.5 / Math.Sqrt(CrTension) * Math.Sqrt(CrRho) '時間縮尺比
+        CrT = CrL ^ 1.5 / Math.Sqrt(CrTension) * Math.Sqrt(CrRho) '時間縮尺比
 
-        CrQ = CrLM * CrLM * CrLM / CrT '流量縮尺比
+        CrQ = CrL * CrL * CrL / CrT '流量縮尺比
 
-        CrA = CrLM / CrT / CrT '加速度縮尺比
+        CrA = CrL / CrT / CrT '加速度縮尺比
 
-        CrS = CrLM * CrLM * CrLM * CrRho
+        CrS = CrL * CrL * CrL * CrRho
 
         CrF = CrS * CrA
 
-        CrP = CrF / CrLM / CrLM
+        CrP = CrF / CrL / CrL
 
         CrM = CrS * CrV
 
-        CrE = CrF * CrLM
+        CrE = CrF * CrL
 
         CrW = CrE / CrT
 
